@@ -1,8 +1,3 @@
-Imports System.Drawing
-Imports System.Globalization
-Imports System.Reflection
-Imports Xunit
-
 Public Class ResourcesTests
 
     <Fact>
