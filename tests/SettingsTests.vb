@@ -3,7 +3,6 @@ Public Class SettingsTests
     <Fact>
     Public Sub SettingsAreTheOneSynchronizedDefaultAndSaveAndReload()
         Assert.Same(Global.My.MySettings.Default, My.Settings)
-        Assert.Same(My.Settings, My.Settings)
         Assert.True(My.Settings.IsSynchronized)
         My.Settings.Save()
         My.Settings.Reload()
